@@ -17,6 +17,7 @@ Public Class Form1
     End Sub
 
     Private Sub 顺时针旋转_Click(sender As Object, e As EventArgs) Handles 顺时针旋转.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         Dim i As Integer
         ' A quarter turn swaps the image's sides, so the box swaps its sides too.
@@ -26,6 +27,7 @@ Public Class Form1
         PictureBox1.Refresh() '避免框叠影
     End Sub
     Private Sub 逆时针旋转_Click(sender As Object, e As EventArgs) Handles 逆时针旋转.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Dim i As Integer
         i = PictureBox1.Height
@@ -35,15 +37,18 @@ Public Class Form1
     End Sub
 
     Private Sub 水平翻转_Click(sender As Object, e As EventArgs) Handles 水平翻转.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         PictureBox1.Refresh() '避免框叠影
     End Sub
     Private Sub 垂直翻转_Click(sender As Object, e As EventArgs) Handles 垂直翻转.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipY)
         PictureBox1.Refresh()
     End Sub
 
     Private Sub 放大_Click(sender As Object, e As EventArgs) Handles 放大.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         If (PictureBox1.Width < PictureBox1.Image.Width * 4 And
             PictureBox1.Height < PictureBox1.Image.Height * 4) Then
             ' Double results are rounded back to Integer, e.g. 444 * 1.1 = 488.4 gives 488. Growth
@@ -59,10 +64,12 @@ Public Class Form1
         End If
     End Sub
     Private Sub 实际像素_Click(sender As Object, e As EventArgs) Handles 实际像素.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Size = PictureBox1.Image.Size
     End Sub
 
     Private Sub 按屏幕大小缩放_Click(sender As Object, e As EventArgs) Handles 按屏幕大小缩放.Click
+        If PictureBox1.Image Is Nothing Then Exit Sub
         Dim bl_height As Integer
         Dim bl_width As Integer
         ' A landscape window fits the image to the client height below the menu; a portrait one

@@ -38,6 +38,11 @@ Public Class Form1Tests
         Assert.Equal(New Size(800, 600), f.PictureBox1.Image.Size)
         f.关闭.PerformClick()
         Assert.Null(f.PictureBox1.Image)
+        ' With no image the image menu leaves the empty box as it is.
+        For Each item In {f.顺时针旋转, f.逆时针旋转, f.水平翻转, f.垂直翻转, f.放大, f.实际像素, f.按屏幕大小缩放}
+            item.PerformClick()
+        Next
+        Assert.Equal(New Size(800, 600), f.PictureBox1.Size)
     End Sub
 
     <Fact>
